@@ -146,10 +146,10 @@ Public Class RAGIONAMENTO
     End Sub
 
     ''' <summary>
-    ''' Asks the current DOMANDA/domSingola in an InputBox until the answer equals risposta. The
-    ''' only way out of the loop is a correct answer, so callers must set risposta and domSingola
-    ''' before each call. An empty reply from Cancel, or the unchanged default "Scrivi qui  ", is
-    ''' never equal to an answer and is marked wrong.
+    ''' Asks the current DOMANDA/domSingola in an InputBox until the answer equals risposta, so
+    ''' callers must set risposta and domSingola before each call. The other way out is C, which
+    ''' closes the program: callers then ask nothing more. An empty reply from Cancel, or the
+    ''' unchanged default "Scrivi qui  ", is never equal to an answer and is marked wrong.
     ''' </summary>
     Sub controllo()
         While 1 = 1
@@ -179,6 +179,7 @@ Public Class RAGIONAMENTO
             rispostaUtente = UCase(rispostaUtente)
             If rispostaUtente = "C" Then
                 Application.Exit()
+                Exit Sub
             End If
             If rispostaUtente = "PROVA" Then prova = 1
             ' NO leaves demo mode and asks the same question again without checking anything.
@@ -396,6 +397,7 @@ Public Class RAGIONAMENTO
             risposta = datox
             domSingola = "Scrivi la parola scomparsa   " & vbCrLf & "nella casella"
             controllo()
+            If rispostaUtente = "C" Then Exit Sub
             lblDatox.BackColor = Color.Orange
             lblDatox.Text = datox
             LblDatoy.Visible = True
@@ -404,6 +406,7 @@ Public Class RAGIONAMENTO
             risposta = datoy
             domSingola = "Scrivi la parola scomparsa   " & vbCrLf & "nella casella"
             controllo()
+            If rispostaUtente = "C" Then Exit Sub
             LblDatoy.BackColor = Color.Orange
             LblDatoy.Text = datoy
             LblDato1.Text = dato1
@@ -413,6 +416,7 @@ Public Class RAGIONAMENTO
             risposta = dato1
             domSingola = "Scrivi la parola scomparsa   " & vbCrLf & "nella casella"
             controllo()
+            If rispostaUtente = "C" Then Exit Sub
             LblDato1.Text = dato1
             LblDato1.BackColor = Color.Orange
             LblDatoy2.Visible = True
@@ -421,6 +425,7 @@ Public Class RAGIONAMENTO
             risposta = datoy
             domSingola = "Scrivi la parola scomparsa   " & vbCrLf & "nella casella"
             controllo()
+            If rispostaUtente = "C" Then Exit Sub
             LblDatoy2.BackColor = Color.PapayaWhip
             LblDatoy2.Text = datoy
             LblDato2.Visible = True
@@ -429,6 +434,7 @@ Public Class RAGIONAMENTO
             risposta = dato2
             domSingola = "Scrivi la parola scomparsa   " & vbCrLf & "nella casella"
             controllo()
+            If rispostaUtente = "C" Then Exit Sub
             LblDato2.BackColor = Color.PapayaWhip
             LblDato2.Text = dato2
             LblDato3.Visible = True
@@ -437,6 +443,7 @@ Public Class RAGIONAMENTO
             risposta = dato3
             domSingola = "Scrivi la parola scomparsa   " & vbCrLf & "nella casella"
             controllo()
+            If rispostaUtente = "C" Then Exit Sub
             LblDato3.BackColor = Color.PapayaWhip
             LblDato3.Text = dato3
             MessageBox.Show(" Ora abbiamo davvero finito")
@@ -458,24 +465,30 @@ Public Class RAGIONAMENTO
             domSingola = "Scegli la parola giusta   " & vbCrLf & "nella nomenclatura a destra" & vbCrLf & "per " & dato3
             risposta = "MINUENDO"
             controllo()
+            If rispostaUtente = "C" Then Exit Sub
             domSingola = "Scegli la parola giusta   " & vbCrLf & "nella nomenclatura a destra" & vbCrLf & "per " & dato2
             risposta = "SOTTRAENDO"
             controllo()
+            If rispostaUtente = "C" Then Exit Sub
             domSingola = "Scegli la parola giusta   " & vbCrLf & "nella nomenclatura a destra" & vbCrLf & "per " & datoy
             risposta = "RESTO"
             controllo()
+            If rispostaUtente = "C" Then Exit Sub
             ' The same relation rewritten as an addition (80 + 200 = 280). Both terms on the left
             ' are therefore ADDENDO.
             Label1.Text = datoy & " + " & dato2 & " = " & dato3
             domSingola = "Scegli la parola giusta   " & vbCrLf & "nella nomenclatura a destra" & vbCrLf & "per " & datoy
             risposta = "ADDENDO"
             controllo()
+            If rispostaUtente = "C" Then Exit Sub
             domSingola = "Scegli la parola giusta   " & vbCrLf & "nella nomenclatura a destra" & vbCrLf & "per " & dato2
             risposta = "ADDENDO"
             controllo()
+            If rispostaUtente = "C" Then Exit Sub
             domSingola = "Scegli la parola giusta   " & vbCrLf & "nella nomenclatura a destra" & vbCrLf & "per " & dato3
             risposta = "SOMMA"
             controllo()
+            If rispostaUtente = "C" Then Exit Sub
             LblDomanda.Text = " ABBIAMO DAVVERO FINITO"
             btnEsco.Visible = True
 

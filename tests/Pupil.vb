@@ -50,6 +50,52 @@ Public Class Pupil
         GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(label, {EventArgs.Empty})
     End Sub
 
+    ''' <summary>Starts Form1 in demo mode and types a key: Form1 opens the data window.</summary>
+    Public Function OpenData() As esamedati
+        Dim main As New Form1()
+        main.Show()
+        main.Button2.PerformClick()
+        main.BtnAvvio.PerformClick()
+        main.TextBox1.Text = "S"
+        Seen.Clear()
+        Return Application.OpenForms.OfType(Of esamedati)().Single()
+    End Function
+
+    ''' <summary>Copies the data and writes the numbers: the data window opens the reasoning window.</summary>
+    Public Function OpenReasoning() As RAGIONAMENTO
+        Dim data = OpenData()
+        Click(data.Label1)
+        For Each copy In {data.TextBox1, data.TextBox2, data.TextBox3, data.TextBox4, data.TextBox5}
+            copy.Text = "k"
+        Next
+        data.btnnumeri.PerformClick()
+        data.TextBox6.Text = "160"
+        data.TextBox7.Text = "280"
+        data.TextBox8.Text = "200"
+        data.TextBox9.Text = "y"
+        data.TextBox10.Text = "x"
+        data.btnRagionamento.PerformClick()
+        Seen.Clear()
+        Return Application.OpenForms.OfType(Of RAGIONAMENTO)().Single()
+    End Function
+
+    ''' <summary>Opens the reasoning window and clicks through the reasoning chain up to the questions.</summary>
+    Public Function OpenQuestions() As RAGIONAMENTO
+        Dim reasoning = OpenReasoning()
+        reasoning.Button1.PerformClick()
+        For Each chain In ReasoningChain(reasoning)
+            Click(chain)
+        Next
+        Seen.Clear()
+        Return reasoning
+    End Function
+
+    ''' <summary>The labels of the reasoning, in the order in which each click shows the next.</summary>
+    Public Shared Function ReasoningChain(reasoning As RAGIONAMENTO) As Label()
+        Return {reasoning.lblRagionamento, reasoning.Label6, reasoning.lblDatox, reasoning.LblDatoy, reasoning.LblDato1,
+                reasoning.Label5, reasoning.LblDatoy2, reasoning.LblDato2, reasoning.LblDato3}
+    End Function
+
     Private Sub clock_Tick(sender As Object, e As EventArgs) Handles clock.Tick
         Dim box = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(f) f.Modal AndAlso f.DialogResult = DialogResult.None)
         If box Is Nothing Then Return
@@ -60,6 +106,7 @@ Public Class Pupil
         Else
             If LookAt IsNot Nothing Then Seen.Add(LookAt.Text)
             Seen.Add(box.Controls.OfType(Of Label)().Single().Text)
+            If answers.Count = 0 Then Throw New InvalidOperationException("a question with no answer left: " & Seen.Last())
             box.Controls.OfType(Of TextBox)().Single().Text = answers.Dequeue()
             box.AcceptButton.PerformClick()
         End If
