@@ -1,4 +1,17 @@
 Public Class Form1Tests
+    Friend Const Sentence1 As String = "Sul suo furgone il fruttivendolo ha già caricato 160 kg tra pere, mele e banane."
+    Friend Const Sentence2 As String = "In magazzino ha 280 kg di patate, ne lascia 200 kg e "
+    Friend Const Sentence3 As String = "carica le altre sul furgone. Quanti kg ha caricato tra frutta e patate?"
+    ''' <summary>The text the pupil copies, on one line.</summary>
+    Friend Const Problem As String = Sentence1 & " " & Sentence2 & Sentence3
+
+    Private Shared Function StartWithoutDemo() As Form1
+        Dim main As New Form1()
+        main.Show()
+        main.Button1.PerformClick()
+        Return main
+    End Function
+
     ''' <summary>Job 1: the program's own start opens Form1 with the yellow box and the demo choice.</summary>
     <Fact>
     Public Sub StartOpensForm1WithTheDemoChoice()
@@ -19,5 +32,85 @@ Public Class Form1Tests
                        GetType(Form1).Assembly.EntryPoint.Invoke(Nothing, {New String() {}})
                    End Sub)
         Assert.NotNull(shown)
+    End Sub
+
+    ''' <summary>Job 2: without the demo both buttons go and the start button comes.</summary>
+    <Fact>
+    Public Sub NoDemoLeavesTheStartButton()
+        Pupil.Play(Sub(p)
+                       Dim main = StartWithoutDemo()
+                       Assert.False(main.Button1.Visible Or main.Button2.Visible)
+                       Assert.True(main.BtnAvvio.Visible)
+                       Assert.Equal("CLICCA PER INIZIARE", main.BtnAvvio.Text)
+                   End Sub)
+    End Sub
+
+    ''' <summary>Job 3: in demo mode the first key fills in the whole text and opens the data window.</summary>
+    <Fact>
+    Public Sub DemoFillsInTheTextAtTheFirstKey()
+        Dim played = Pupil.Play(Sub(p)
+                                    Dim main As New Form1()
+                                    main.Show()
+                                    main.Button2.PerformClick()
+                                    Assert.False(main.Button1.Visible Or main.Button2.Visible)
+                                    main.BtnAvvio.PerformClick()
+                                    main.TextBox1.Text = "S"
+                                    Assert.Equal(Problem, main.TextBox1.Text)
+                                    Assert.True(Application.OpenForms.OfType(Of esamedati)().Single().Visible)
+                                End Sub)
+        ' Filling in the box raises TextChanged again inside the handler, so the message comes twice.
+        Assert.Equal({"testo completato", "testo completato"}, played.Seen)
+    End Sub
+
+    ''' <summary>Job 4: the start button shows the problem on three lines and the copy instruction.</summary>
+    <Fact>
+    Public Sub StartShowsTheProblemOnThreeLines()
+        Pupil.Play(Sub(p)
+                       Dim main = StartWithoutDemo()
+                       main.BtnAvvio.PerformClick()
+                       Assert.True(main.LbltESTO.Visible)
+                       Assert.Equal({Sentence1 & " ", Sentence2, Sentence3}, main.LbltESTO.Text.Split({vbCrLf}, StringSplitOptions.None))
+                       Assert.True(main.BtnCopiatesto.Visible)
+                       Assert.Equal("Copia il testo del problema", main.BtnCopiatesto.Text)
+                       Assert.False(main.BtnAvvio.Visible)
+                   End Sub)
+    End Sub
+
+    ''' <summary>
+    ''' Job 5: each character is checked against the start of the text; a wrong one shows ERRORE until
+    ''' it is mended, and the whole text opens the data window. Without the demo nothing is filled in.
+    ''' </summary>
+    <Fact>
+    Public Sub CopyingTheTextChecksEveryCharacter()
+        Dim played = Pupil.Play(Sub(p)
+                                    Dim main = StartWithoutDemo()
+                                    main.BtnAvvio.PerformClick()
+                                    main.TextBox1.Text = "Sul"
+                                    Assert.Equal("Sul", main.TextBox1.Text)
+                                    Assert.False(main.LblErrore.Visible)
+                                    main.TextBox1.Text = "Sux"
+                                    Assert.True(main.LblErrore.Visible)
+                                    Assert.Equal("ERRORE", main.LblErrore.Text)
+                                    main.TextBox1.Text = "Sul s"
+                                    Assert.False(main.LblErrore.Visible)
+                                    Assert.Empty(Application.OpenForms.OfType(Of esamedati)())
+                                    main.TextBox1.Text = Problem
+                                    Assert.False(main.TextBox1.Visible Or main.BtnCopiatesto.Visible)
+                                    Assert.True(Application.OpenForms.OfType(Of esamedati)().Single().Visible)
+                                End Sub)
+        Assert.Equal({"errato", "testo completato"}, played.Seen)
+    End Sub
+
+    ''' <summary>The check stops at the end of the text: one more character is wrong.</summary>
+    <Fact>
+    Public Sub TextLongerThanTheProblemIsWrong()
+        Dim played = Pupil.Play(Sub(p)
+                                    Dim main = StartWithoutDemo()
+                                    main.BtnAvvio.PerformClick()
+                                    main.TextBox1.Text = Problem & "?"
+                                    Assert.True(main.LblErrore.Visible)
+                                    Assert.Empty(Application.OpenForms.OfType(Of esamedati)())
+                                End Sub)
+        Assert.Equal({"errato"}, played.Seen)
     End Sub
 End Class

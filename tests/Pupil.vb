@@ -61,13 +61,20 @@ Public Class Pupil
         Return Application.OpenForms.OfType(Of esamedati)().Single()
     End Function
 
-    ''' <summary>Copies the data and writes the numbers: the data window opens the reasoning window.</summary>
-    Public Function OpenReasoning() As RAGIONAMENTO
+    ''' <summary>Opens the data window and copies the five data.</summary>
+    Public Function CopyData() As esamedati
         Dim data = OpenData()
         Click(data.Label1)
         For Each copy In {data.TextBox1, data.TextBox2, data.TextBox3, data.TextBox4, data.TextBox5}
             copy.Text = "k"
         Next
+        Seen.Clear()
+        Return data
+    End Function
+
+    ''' <summary>Writes the numbers and the unknowns: the data window opens the reasoning window.</summary>
+    Public Function OpenReasoning() As RAGIONAMENTO
+        Dim data = CopyData()
         data.btnnumeri.PerformClick()
         data.TextBox6.Text = "160"
         data.TextBox7.Text = "280"
