@@ -29,7 +29,7 @@ Public Class Form1
     Dim datox As String = "kg CARICATI"
 
     Dim testoMio As String
-    Dim testo As String
+    Dim testo As String = frase1 + " " + frase2 + frase3
     Dim errore As Integer
     Dim numCar As Integer
 
@@ -57,14 +57,17 @@ Public Class Form1
 
     Private Sub TextBox1_TextChanged(sender As System.Object, e As System.EventArgs) Handles TextBox1.TextChanged
         Dim testoPrec As String
-        ' In demo mode (prova = 1) any change replaces the box with the whole problem text, which
-        ' then falls through to the completion step.
+        ' In demo mode (prova = 1) any change replaces the box with the whole problem text. That
+        ' raises this handler again, and that pass falls through to the completion step.
         If prova = 1 Then
-            TextBox1.Text = testo
+            If TextBox1.Text <> testo Then
+                TextBox1.Text = testo
+                Exit Sub
+            End If
         Else
             testoMio = TextBox1.Text
-            ' testo is set only in BtnAvvio_Click, so this handler depends on that click having
-            ' run first.
+            ' testo holds the problem text from the start, so keys typed before BtnAvvio_Click are
+            ' checked too.
             numCar = testoMio.Length
             ' Caps the prefix length so Substring cannot run past testo. Longer input still fails
             ' the comparison below.

@@ -58,8 +58,7 @@ Public Class Form1Tests
                                     Assert.Equal(Problem, main.TextBox1.Text)
                                     Assert.True(Application.OpenForms.OfType(Of esamedati)().Single().Visible)
                                 End Sub)
-        ' Filling in the box raises TextChanged again inside the handler, so the message comes twice.
-        Assert.Equal({"testo completato", "testo completato"}, played.Seen)
+        Assert.Equal({"testo completato"}, played.Seen)
     End Sub
 
     ''' <summary>Job 4: the start button shows the problem on three lines and the copy instruction.</summary>
@@ -84,6 +83,8 @@ Public Class Form1Tests
     Public Sub CopyingTheTextChecksEveryCharacter()
         Dim played = Pupil.Play(Sub(p)
                                     Dim main = StartWithoutDemo()
+                                    ' A key typed before the start is checked against the text too.
+                                    main.TextBox1.Text = "S"
                                     main.BtnAvvio.PerformClick()
                                     main.TextBox1.Text = "Sul"
                                     Assert.Equal("Sul", main.TextBox1.Text)
