@@ -91,7 +91,10 @@ Public Class esamedati
         testo = datoy ' è il quarto dato ricopiato sulla grat. orizz.
         ' As in TextBox1, the content is replaced by datoy, so the following check always
         ' succeeds.
-        TextBox4.Text = testo
+        If TextBox4.Text <> testo Then
+            TextBox4.Text = testo
+            Exit Sub
+        End If
         If TextBox4.Text = testo Then  ' ha copiato bene il quarto dato 
             MessageBox.Show("testo completato")
             ' abilito ricopia il quinto dato
@@ -105,7 +108,10 @@ Public Class esamedati
     Private Sub TextBox2_TextChanged(sender As Object, e As EventArgs) Handles TextBox2.TextChanged
         testo = dato2 ' è il secondo dato ricopiato sulla grat. orizz.
         ' The content is replaced by dato2, so the following check always succeeds.
-        TextBox2.Text = testo
+        If TextBox2.Text <> testo Then
+            TextBox2.Text = testo
+            Exit Sub
+        End If
         If TextBox2.Text = testo Then  ' ha copiato bene il secondo dato 
             MessageBox.Show("testo completato")
             ' abilito ricopia il terzo dato
@@ -119,7 +125,10 @@ Public Class esamedati
     Private Sub TextBox3_TextChanged(sender As Object, e As EventArgs) Handles TextBox3.TextChanged
         testo = dato3 ' è il terzo dato ricopiato sulla grat. orizz.
         ' The content is replaced by dato3, so the following check always succeeds.
-        TextBox3.Text = testo
+        If TextBox3.Text <> testo Then
+            TextBox3.Text = testo
+            Exit Sub
+        End If
         If TextBox3.Text = testo Then  ' ha copiato bene il terzo dato 
             MessageBox.Show("testo completato")
           
@@ -133,7 +142,10 @@ Public Class esamedati
     Private Sub TextBox5_TextChanged(sender As Object, e As EventArgs) Handles TextBox5.TextChanged
         testo = datox ' è il quinto dato ricopiato sulla grat. orizz.
         ' The content is replaced by datox, so the following check always succeeds.
-        TextBox5.Text = testo
+        If TextBox5.Text <> testo Then
+            TextBox5.Text = testo
+            Exit Sub
+        End If
         If TextBox5.Text = testo Then  ' ha copiato bene il quinto dato 
             MessageBox.Show("testo completato")
             If prova = 1 Then
@@ -272,8 +284,12 @@ Public Class esamedati
     Private Sub TextBox1_TextChanged(sender As Object, e As EventArgs) Handles TextBox1.TextChanged
         testo = dato1 ' è il primo dato ricopiato sulla grat. orizz.
         ' Any keystroke replaces the box content with the expected label, so the first character
-        ' typed completes the copy and moves on to the next box.
-        TextBox1.Text = testo
+        ' typed completes the copy and moves on to the next box. The replacement raises this
+        ' handler again, and that pass is the one that goes on.
+        If TextBox1.Text <> testo Then
+            TextBox1.Text = testo
+            Exit Sub
+        End If
         MessageBox.Show("testo completato")
         TextBox3.Visible = False
         TextBox2.Visible = True ' abilito successivo
@@ -288,7 +304,7 @@ Public Class esamedati
 
         ' The unknowns are checked against the whole string, not a prefix, because they are one
         ' character long.
-        If TextBox10.Text <> testo Then
+        If TextBox10.Text <> testo And TextBox10.Text <> "" Then
             MessageBox.Show("errato")
             correzione()
             TextBox10.Text = ""
@@ -310,8 +326,9 @@ Public Class esamedati
         testo = numdatoy ' numero y scelto dal problema
         testoMio = TextBox9.Text
 
-        ' The whole text must equal "y". Any other character is reported and the box is cleared.
-        If TextBox9.Text <> testo Then
+        ' The whole text must equal "y". Any other character is reported and the box is cleared;
+        ' the empty box that this leaves is not checked again.
+        If TextBox9.Text <> testo And TextBox9.Text <> "" Then
             MessageBox.Show("errato")
             correzione()
             TextBox9.Text = ""

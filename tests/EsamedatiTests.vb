@@ -40,8 +40,7 @@ Public Class EsamedatiTests
                                     Assert.StartsWith("SCRIVIAMO I NUMERI", data.btnnumeri.Text)
                                     Assert.False(data.LblDati.Visible)
                                 End Sub)
-        ' Each handler fills in its own box, which raises TextChanged again: two messages a datum.
-        Assert.Equal(Enumerable.Repeat("testo completato", 10), played.Seen)
+        Assert.Equal(Enumerable.Repeat("testo completato", 5), played.Seen)
     End Sub
 
     ''' <summary>Job 8: SCRIVIAMO I NUMERI opens the number boxes, the first one coral.</summary>
@@ -87,9 +86,8 @@ Public Class EsamedatiTests
                                     Assert.True(data.btnRagionamento.Visible)
                                     Assert.False(data.btnAttenzione.Visible Or data.btnnumeri.Visible)
                                 End Sub)
-        ' Clearing the y box raises TextChanged with an empty text, which is checked and wrong too.
         Assert.Equal({"errato", "leggi il messaggio", "testo completato", "testo completato", "testo completato",
-                      "errato", "leggi il messaggio", "errato", "leggi il messaggio", "testo completato", "testo completato"}, played.Seen)
+                      "errato", "leggi il messaggio", "testo completato", "testo completato"}, played.Seen)
     End Sub
 
     ''' <summary>A number is checked as the start of the right one: a right start is quiet, a longer number is wrong.</summary>
@@ -118,7 +116,7 @@ Public Class EsamedatiTests
                                     Assert.Equal("  risposta giusta >>>>   x", data.lblCorrezione.Text)
                                     Assert.False(data.btnRagionamento.Visible)
                                 End Sub)
-        Assert.Equal({"errato", "leggi il messaggio", "errato", "leggi il messaggio"}, played.Seen)
+        Assert.Equal({"errato", "leggi il messaggio"}, played.Seen)
     End Sub
 
     ''' <summary>Job 10: Per continuare opens the reasoning window and closes the data window.</summary>
