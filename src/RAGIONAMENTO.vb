@@ -251,13 +251,13 @@ Public Class RAGIONAMENTO
                 Exit Sub
             End If
             domSingola = "Scrivi il risultato di " & opIpsilon
-            lblAdd2bis.Text = primOperazione & "  " & numRisul1
             ' Assigning the Integer to the String stores "80", so the pupil must type digits only.
             risposta = numRisul1
             controllo()
             If rispostaUtente = "C" Then
                 Exit Sub
             End If
+            lblAdd2bis.Text = primOperazione & "  " & numRisul1
             ' The same question is asked twice. It is asked here for the second scheme, and again
             ' after y is put into the first scheme.
             domSingola = "numero di " & vbCrLf & datoy
@@ -280,11 +280,11 @@ Public Class RAGIONAMENTO
             domSingola = "Scrivi il risultato di " & vbCrLf & secondOperazione
 
 
-            lblAddUno.Text = secondOperazione & "  " & numRisul2
             controllo()
             If rispostaUtente = "C" Then
                 Exit Sub
             End If
+            lblAddUno.Text = secondOperazione & "  " & numRisul2
             lblDatox.Text = numRisul2 & "  " & datox
             LblDomanda.Visible = True
             risposta = numRisul2
