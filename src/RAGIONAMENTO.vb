@@ -51,7 +51,7 @@ Public Class RAGIONAMENTO
     Dim evidenziaDati As Integer = 0
     Dim numCar As Integer
 
-    Private Sub Form3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub RAGIONAMENTO_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
     End Sub
 
@@ -84,7 +84,7 @@ Public Class RAGIONAMENTO
 
     End Sub
 
-    Private Sub lablDatox_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblDatox.Click
+    Private Sub lblDatox_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblDatox.Click
         lblDatox.Text = numdatox & "  " & datox
         LblDatoy.Visible = True
     End Sub
