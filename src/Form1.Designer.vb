@@ -23,7 +23,7 @@ Partial Class Form1
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.BtnAvvio = New System.Windows.Forms.Button()
-        Me.LbltESTO = New System.Windows.Forms.Label()
+        Me.LblTesto = New System.Windows.Forms.Label()
         Me.TextBox1 = New System.Windows.Forms.TextBox()
         Me.btnContinua = New System.Windows.Forms.Button()
         Me.BtnCopiatesto = New System.Windows.Forms.Button()
@@ -44,17 +44,17 @@ Partial Class Form1
         Me.BtnAvvio.UseVisualStyleBackColor = True
         Me.BtnAvvio.Visible = False
         '
-        'LbltESTO
+        'LblTesto
         '
-        Me.LbltESTO.AutoSize = True
-        Me.LbltESTO.Font = New System.Drawing.Font("Microsoft Sans Serif", 15.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.LbltESTO.Location = New System.Drawing.Point(138, 45)
-        Me.LbltESTO.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
-        Me.LbltESTO.Name = "LbltESTO"
-        Me.LbltESTO.Size = New System.Drawing.Size(82, 25)
-        Me.LbltESTO.TabIndex = 1
-        Me.LbltESTO.Text = "TESTO"
-        Me.LbltESTO.Visible = False
+        Me.LblTesto.AutoSize = True
+        Me.LblTesto.Font = New System.Drawing.Font("Microsoft Sans Serif", 15.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.LblTesto.Location = New System.Drawing.Point(138, 45)
+        Me.LblTesto.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.LblTesto.Name = "LblTesto"
+        Me.LblTesto.Size = New System.Drawing.Size(82, 25)
+        Me.LblTesto.TabIndex = 1
+        Me.LblTesto.Text = "TESTO"
+        Me.LblTesto.Visible = False
         '
         'TextBox1
         '
@@ -125,7 +125,7 @@ Partial Class Form1
         Me.Controls.Add(Me.BtnCopiatesto)
         Me.Controls.Add(Me.btnContinua)
         Me.Controls.Add(Me.TextBox1)
-        Me.Controls.Add(Me.LbltESTO)
+        Me.Controls.Add(Me.LblTesto)
         Me.Controls.Add(Me.BtnAvvio)
         Me.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Margin = New System.Windows.Forms.Padding(4, 5, 4, 5)
@@ -136,7 +136,7 @@ Partial Class Form1
 
     End Sub
     Friend WithEvents BtnAvvio As System.Windows.Forms.Button
-    Friend WithEvents LbltESTO As System.Windows.Forms.Label
+    Friend WithEvents LblTesto As System.Windows.Forms.Label
     Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
     Friend WithEvents btnContinua As System.Windows.Forms.Button
     Friend WithEvents BtnCopiatesto As System.Windows.Forms.Button

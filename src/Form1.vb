@@ -41,10 +41,10 @@ Public Class Form1
         If (lavoro = 1) Then
             esamedati.Show()
         End If
-        LbltESTO.Visible = True
+        LblTesto.Visible = True
         BtnCopiatesto.Visible = True
 
-        LbltESTO.Text = frase1 + " " + ControlChars.NewLine + frase2 + ControlChars.NewLine + frase3
+        LblTesto.Text = frase1 + " " + ControlChars.NewLine + frase2 + ControlChars.NewLine + frase3
 
         ' The pupil must type this string: one line, no line breaks. frase2 ends in a space, so
         ' frase3 joins it directly.
@@ -95,7 +95,7 @@ Public Class Form1
         esamedati.Show()
     End Sub
 
-    Private Sub LbltESTO_Click(sender As System.Object, e As System.EventArgs) Handles LbltESTO.Click
+    Private Sub LblTesto_Click(sender As System.Object, e As System.EventArgs) Handles LblTesto.Click
 
     End Sub
 

@@ -37,8 +37,8 @@ Partial Class RAGIONAMENTO
         Me.LblDomanda = New System.Windows.Forms.Label()
         Me.lblAddUno = New System.Windows.Forms.Label()
         Me.lblAddDue = New System.Windows.Forms.Label()
-        Me.LblCrrezione = New System.Windows.Forms.Label()
-        Me.LBLcOMMENTO = New System.Windows.Forms.Label()
+        Me.LblCorrezione = New System.Windows.Forms.Label()
+        Me.LblCommento = New System.Windows.Forms.Label()
         Me.lblAdd2bis = New System.Windows.Forms.Label()
         Me.btnEsco = New System.Windows.Forms.Button()
         Me.SuspendLayout()
@@ -229,31 +229,31 @@ Partial Class RAGIONAMENTO
         Me.lblAddDue.Text = "Label2"
         Me.lblAddDue.Visible = False
         '
-        'LblCrrezione
+        'LblCorrezione
         '
-        Me.LblCrrezione.AutoSize = True
-        Me.LblCrrezione.BackColor = System.Drawing.Color.Snow
-        Me.LblCrrezione.Font = New System.Drawing.Font("Microsoft Sans Serif", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.LblCrrezione.Location = New System.Drawing.Point(33, 525)
-        Me.LblCrrezione.Margin = New System.Windows.Forms.Padding(5, 0, 5, 0)
-        Me.LblCrrezione.Name = "LblCrrezione"
-        Me.LblCrrezione.Size = New System.Drawing.Size(100, 24)
-        Me.LblCrrezione.TabIndex = 16
-        Me.LblCrrezione.Text = "correzione"
-        Me.LblCrrezione.Visible = False
+        Me.LblCorrezione.AutoSize = True
+        Me.LblCorrezione.BackColor = System.Drawing.Color.Snow
+        Me.LblCorrezione.Font = New System.Drawing.Font("Microsoft Sans Serif", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.LblCorrezione.Location = New System.Drawing.Point(33, 525)
+        Me.LblCorrezione.Margin = New System.Windows.Forms.Padding(5, 0, 5, 0)
+        Me.LblCorrezione.Name = "LblCorrezione"
+        Me.LblCorrezione.Size = New System.Drawing.Size(100, 24)
+        Me.LblCorrezione.TabIndex = 16
+        Me.LblCorrezione.Text = "correzione"
+        Me.LblCorrezione.Visible = False
         '
-        'LBLcOMMENTO
+        'LblCommento
         '
-        Me.LBLcOMMENTO.AutoSize = True
-        Me.LBLcOMMENTO.BackColor = System.Drawing.Color.LemonChiffon
-        Me.LBLcOMMENTO.Font = New System.Drawing.Font("Microsoft Sans Serif", 15.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.LBLcOMMENTO.Location = New System.Drawing.Point(46, 355)
-        Me.LBLcOMMENTO.Margin = New System.Windows.Forms.Padding(5, 0, 5, 0)
-        Me.LBLcOMMENTO.Name = "LBLcOMMENTO"
-        Me.LBLcOMMENTO.Size = New System.Drawing.Size(137, 25)
-        Me.LBLcOMMENTO.TabIndex = 17
-        Me.LBLcOMMENTO.Text = "COMMENTO"
-        Me.LBLcOMMENTO.Visible = False
+        Me.LblCommento.AutoSize = True
+        Me.LblCommento.BackColor = System.Drawing.Color.LemonChiffon
+        Me.LblCommento.Font = New System.Drawing.Font("Microsoft Sans Serif", 15.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.LblCommento.Location = New System.Drawing.Point(46, 355)
+        Me.LblCommento.Margin = New System.Windows.Forms.Padding(5, 0, 5, 0)
+        Me.LblCommento.Name = "LblCommento"
+        Me.LblCommento.Size = New System.Drawing.Size(137, 25)
+        Me.LblCommento.TabIndex = 17
+        Me.LblCommento.Text = "COMMENTO"
+        Me.LblCommento.Visible = False
         '
         'lblAdd2bis
         '
@@ -286,8 +286,8 @@ Partial Class RAGIONAMENTO
         Me.ClientSize = New System.Drawing.Size(1184, 762)
         Me.Controls.Add(Me.btnEsco)
         Me.Controls.Add(Me.lblAdd2bis)
-        Me.Controls.Add(Me.LBLcOMMENTO)
-        Me.Controls.Add(Me.LblCrrezione)
+        Me.Controls.Add(Me.LblCommento)
+        Me.Controls.Add(Me.LblCorrezione)
         Me.Controls.Add(Me.lblAddDue)
         Me.Controls.Add(Me.lblAddUno)
         Me.Controls.Add(Me.LblDomanda)
@@ -326,8 +326,8 @@ Partial Class RAGIONAMENTO
     Friend WithEvents LblDomanda As System.Windows.Forms.Label
     Friend WithEvents lblAddUno As System.Windows.Forms.Label
     Friend WithEvents lblAddDue As System.Windows.Forms.Label
-    Friend WithEvents LblCrrezione As System.Windows.Forms.Label
-    Friend WithEvents LBLcOMMENTO As System.Windows.Forms.Label
+    Friend WithEvents LblCorrezione As System.Windows.Forms.Label
+    Friend WithEvents LblCommento As System.Windows.Forms.Label
     Friend WithEvents lblAdd2bis As System.Windows.Forms.Label
     Friend WithEvents btnEsco As System.Windows.Forms.Button
 

@@ -79,8 +79,8 @@ Public Class RAGIONAMENTO
         Else
 
         End If
-        LBLcOMMENTO.Text = "Impostiamo il RAGIONAMENTO " & vbCrLf & " per risolvere il problema"
-        LBLcOMMENTO.Visible = True
+        LblCommento.Text = "Impostiamo il RAGIONAMENTO " & vbCrLf & " per risolvere il problema"
+        LblCommento.Visible = True
 
     End Sub
 
@@ -90,7 +90,7 @@ Public Class RAGIONAMENTO
     End Sub
 
     Private Sub LblDatoy_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LblDatoy.Click
-        LBLcOMMENTO.Text = " Penso di usare il numero di " & vbCrLf & datoy & ", non lo conosco, lo chiamo y."
+        LblCommento.Text = " Penso di usare il numero di " & vbCrLf & datoy & ", non lo conosco, lo chiamo y."
         LblDatoy.Text = numdatoy & "  " & datoy
         LblDato1.Visible = True
     End Sub
@@ -102,32 +102,32 @@ Public Class RAGIONAMENTO
     ''' </summary>
     Private Sub Label6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label6.Click
         Label6.Text = "PRIMA OPERAZIONE" & vbCrLf & "DEL RAGIONAMENTO"
-        LBLcOMMENTO.Text = " Devo calcolare il numero di  " & datox & "." & vbCrLf & "Chiamo x (ics non per) il numero di" & datox & "."
+        LblCommento.Text = " Devo calcolare il numero di  " & datox & "." & vbCrLf & "Chiamo x (ics non per) il numero di" & datox & "."
         lblDatox.Visible = True
 
     End Sub
 
     Private Sub LblDato1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LblDato1.Click
-        LBLcOMMENTO.Text = " Penso di usare  il numero di  " & dato1 & "," & vbCrLf & "che è " & numDato1 & "."
+        LblCommento.Text = " Penso di usare  il numero di  " & dato1 & "," & vbCrLf & "che è " & numDato1 & "."
         LblDato1.Text = numDato1 & "  " & dato1
         Label5.Visible = True
     End Sub
 
     Private Sub Label5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label5.Click
         Label5.Text = "SECONDA OPERAZIONE" & vbCrLf & "DEL RAGIONAMENTO"
-        LBLcOMMENTO.Text = " Imposto l'operazione per trovare   " & vbCrLf & " y " & datoy & "."
+        LblCommento.Text = " Imposto l'operazione per trovare   " & vbCrLf & " y " & datoy & "."
         LblDatoy2.Visible = True
     End Sub
 
     Private Sub LblDatoy2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LblDatoy2.Click
-        LBLcOMMENTO.Text = " Imposto l'operazione per trovare   " & vbCrLf & " y " & datoy & "."
+        LblCommento.Text = " Imposto l'operazione per trovare   " & vbCrLf & " y " & datoy & "."
         LblDatoy2.Text = numdatoy & "    " & datoy
         LblDato2.Visible = True
     End Sub
 
     Private Sub LblDato2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LblDato2.Click
         LblDato2.Text = numDato2 & "  " & dato2
-        LBLcOMMENTO.Text = " Penso di usare  " & vbCrLf & dato2 & " che sono " & numDato2 & "."
+        LblCommento.Text = " Penso di usare  " & vbCrLf & dato2 & " che sono " & numDato2 & "."
         LblDato3.Visible = True
     End Sub
 
@@ -135,10 +135,10 @@ Public Class RAGIONAMENTO
         LblDato3.Text = numDato3 & "  " & dato3
         ' This line adds to the text left by the LblDato2 click, so that click has to come first.
         ' The chain guarantees it.
-        LBLcOMMENTO.Text = LBLcOMMENTO.Text & vbCrLf & dato3 & " che sono " & numDato3 & "."
+        LblCommento.Text = LblCommento.Text & vbCrLf & dato3 & " che sono " & numDato3 & "."
         MessageBox.Show("ABBIAMO IMPOSTATO IL RAGIONAMENTO")
         BtnDomande.Visible = True
-        LBLcOMMENTO.Visible = False
+        LblCommento.Visible = False
     End Sub
 
     Private Sub BtnDomande_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnDomande.Click
@@ -162,7 +162,7 @@ Public Class RAGIONAMENTO
             End If
             ' The correction label is hidden at the top of every pass. The text set after a wrong
             ' answer is therefore seen only while the ERRATO message box is open.
-            LblCrrezione.Visible = False
+            LblCorrezione.Visible = False
             LblDomanda.Visible = True
             ' Both sides are upper-cased before comparing, so the check ignores case. The match is
             ' otherwise exact: "x=y+160" must be typed as "X=Y+160" with no spaces, and "più"
@@ -175,7 +175,7 @@ Public Class RAGIONAMENTO
             If prova = 1 Then LblDomanda.Text = " DEMO " & vbCrLf & " per uscire da modalità DEMO scrivi NO " & vbCrLf & vbCrLf & DOMANDA & vbCrLf & vbCrLf & domSingola & vbCrLf & "risposta giusta " & risposta
             ' The box is placed relative to the form's current position.
             rispostaUtente = InputBox(DOMANDA & vbCrLf & domSingola, "CIAO", "Scrivi qui  ", Me.Left + 50, Me.Top + 500)
-            LblCrrezione.Visible = False
+            LblCorrezione.Visible = False
             rispostaUtente = UCase(rispostaUtente)
             If rispostaUtente = "C" Then
                 Application.Exit()
@@ -193,15 +193,15 @@ Public Class RAGIONAMENTO
                     MessageBox.Show("GIUSTO ")
                     Exit While
                 Else
-                    LblCrrezione.Visible = True
-                    LblCrrezione.Text = "  La risposta corretta è questa " & vbCrLf & risposta
-                    LblCrrezione.Text = LblCrrezione.Text & vbCrLf & "tu hai scritto " & vbCrLf & rispostaUtente
+                    LblCorrezione.Visible = True
+                    LblCorrezione.Text = "  La risposta corretta è questa " & vbCrLf & risposta
+                    LblCorrezione.Text = LblCorrezione.Text & vbCrLf & "tu hai scritto " & vbCrLf & rispostaUtente
                     MessageBox.Show(" ERRATO")
                 End If
             End If
 
         End While
-        LblCrrezione.Visible = False
+        LblCorrezione.Visible = False
         LblDomanda.Visible = True
         Label1.Visible = True
 

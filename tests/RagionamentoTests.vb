@@ -31,11 +31,11 @@ Public Class RagionamentoTests
                                         If i < 8 Then Assert.False(chain(i + 1).Visible)
                                         Pupil.Click(chain(i))
                                         Assert.Equal(steps(i), chain(i).Text)
-                                        If i = 0 Then Assert.Equal("Impostiamo il RAGIONAMENTO " & vbCrLf & " per risolvere il problema", reasoning.LBLcOMMENTO.Text)
+                                        If i = 0 Then Assert.Equal("Impostiamo il RAGIONAMENTO " & vbCrLf & " per risolvere il problema", reasoning.LblCommento.Text)
                                         If i < 8 Then Assert.True(chain(i + 1).Visible)
                                     Next
-                                    Assert.Equal(" Penso di usare  " & vbCrLf & "kg PATATE NON CARICATI che sono 200." & vbCrLf & "kg PATATE che sono 280.", reasoning.LBLcOMMENTO.Text)
-                                    Assert.False(reasoning.LBLcOMMENTO.Visible)
+                                    Assert.Equal(" Penso di usare  " & vbCrLf & "kg PATATE NON CARICATI che sono 200." & vbCrLf & "kg PATATE che sono 280.", reasoning.LblCommento.Text)
+                                    Assert.False(reasoning.LblCommento.Visible)
                                     Assert.True(reasoning.BtnDomande.Visible)
                                 End Sub)
         Assert.Equal({"ABBIAMO IMPOSTATO IL RAGIONAMENTO"}, played.Seen)
@@ -60,7 +60,7 @@ Public Class RagionamentoTests
         Assert.EndsWith("Copia l'espressione x=y+160", played.Seen(wrong - 1))
         Assert.Equal(played.Seen(wrong - 1), played.Seen(wrong + 2))
         Assert.Contains("Sostituiamo y nel primo schema", played.Seen)
-        Assert.Equal("  La risposta corretta è questa " & vbCrLf & "X=Y+160" & vbCrLf & "tu hai scritto " & vbCrLf & "X=Y+16", reasoning.LblCrrezione.Text)
+        Assert.Equal("  La risposta corretta è questa " & vbCrLf & "X=Y+160" & vbCrLf & "tu hai scritto " & vbCrLf & "X=Y+16", reasoning.LblCorrezione.Text)
         Assert.Equal({"80+160 =  240", "280-200=  80", "80 kg PATATE CARICATI", "80 kg PATATE CARICATI", "240  kg CARICATI"},
                      {reasoning.lblAddUno.Text, reasoning.lblAdd2bis.Text, reasoning.LblDatoy2.Text, reasoning.LblDatoy.Text, reasoning.lblDatox.Text})
     End Sub
