@@ -1,7 +1,7 @@
 Public Class EsamedatiTests
     Private Shared ReadOnly DataNames As String() = {"kg FRUTTA CARICATI", "kg PATATE", "kg PATATE NON CARICATI", "kg PATATE CARICATI", "kg CARICATI"}
 
-    ''' <summary>Job 6: CLICCA shows the problem, the data list and the first copy box; the list brings it back.</summary>
+    ''' <summary>CLICCA shows the problem, the data list and the first copy box; the list brings it back.</summary>
     <Fact>
     Public Sub ClickShowsTheProblemAndTheData()
         Pupil.Play(Sub(p)
@@ -20,7 +20,7 @@ Public Class EsamedatiTests
                    End Sub)
     End Sub
 
-    ''' <summary>Job 7: the first key in each copy box fills in the datum and opens the next box.</summary>
+    ''' <summary>The first key in each copy box fills in the datum and opens the next box.</summary>
     <Fact>
     Public Sub CopyingTheFiveData()
         Dim played = Pupil.Play(Sub(p)
@@ -43,7 +43,7 @@ Public Class EsamedatiTests
         Assert.Equal(Enumerable.Repeat("testo completato", 5), played.Seen)
     End Sub
 
-    ''' <summary>Job 8: SCRIVIAMO I NUMERI opens the number boxes, the first one coral.</summary>
+    ''' <summary>SCRIVIAMO I NUMERI opens the number boxes, the first one coral.</summary>
     <Fact>
     Public Sub NumbersButtonOpensTheNumberBoxes()
         Pupil.Play(Sub(p)
@@ -57,7 +57,7 @@ Public Class EsamedatiTests
     End Sub
 
     ''' <summary>
-    ''' Job 9: a wrong digit shows the right number and clears the box; after the three numbers the
+    ''' A wrong digit shows the right number and clears the box; after the three numbers the
     ''' warning asks for y, then x; a wrong letter is cleared; after x the way on appears.
     ''' </summary>
     <Fact>
@@ -119,7 +119,7 @@ Public Class EsamedatiTests
         Assert.Equal({"errato", "leggi il messaggio"}, played.Seen)
     End Sub
 
-    ''' <summary>Job 10: Per continuare opens the reasoning window and closes the data window.</summary>
+    ''' <summary>Per continuare opens the reasoning window and closes the data window.</summary>
     <Fact>
     Public Sub ContinueOpensTheReasoningAndClosesTheData()
         Pupil.Play(Sub(p)

@@ -12,7 +12,7 @@ Public Class Form1Tests
         Return main
     End Function
 
-    ''' <summary>Job 1: the program's own start opens Form1 with the yellow box and the demo choice.</summary>
+    ''' <summary>The program's own start opens Form1 with the yellow box and the demo choice.</summary>
     <Fact>
     Public Sub StartOpensForm1WithTheDemoChoice()
         Dim shown As Form1 = Nothing
@@ -34,7 +34,7 @@ Public Class Form1Tests
         Assert.NotNull(shown)
     End Sub
 
-    ''' <summary>Job 2: without the demo both buttons go and the start button comes.</summary>
+    ''' <summary>Without the demo both buttons go and the start button comes.</summary>
     <Fact>
     Public Sub NoDemoLeavesTheStartButton()
         Pupil.Play(Sub(p)
@@ -45,7 +45,7 @@ Public Class Form1Tests
                    End Sub)
     End Sub
 
-    ''' <summary>Job 3: in demo mode the first key fills in the whole text and opens the data window.</summary>
+    ''' <summary>In demo mode the first key fills in the whole text and opens the data window.</summary>
     <Fact>
     Public Sub DemoFillsInTheTextAtTheFirstKey()
         Dim played = Pupil.Play(Sub(p)
@@ -61,7 +61,7 @@ Public Class Form1Tests
         Assert.Equal({"testo completato"}, played.Seen)
     End Sub
 
-    ''' <summary>Job 4: the start button shows the problem on three lines and the copy instruction.</summary>
+    ''' <summary>The start button shows the problem on three lines and the copy instruction.</summary>
     <Fact>
     Public Sub StartShowsTheProblemOnThreeLines()
         Pupil.Play(Sub(p)
@@ -76,7 +76,7 @@ Public Class Form1Tests
     End Sub
 
     ''' <summary>
-    ''' Job 5: each character is checked against the start of the text; a wrong one shows ERRORE until
+    ''' Each character is checked against the start of the text; a wrong one shows ERRORE until
     ''' it is mended, and the whole text opens the data window. Without the demo nothing is filled in.
     ''' </summary>
     <Fact>

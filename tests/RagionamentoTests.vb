@@ -1,7 +1,7 @@
 Public Class RagionamentoTests
     Private Shared ReadOnly Verdicts As String() = {"GIUSTO ", " ERRATO"}
 
-    ''' <summary>Job 11: AVANTI shows the problem and the data with y and x, and CLICCA on the right.</summary>
+    ''' <summary>AVANTI shows the problem and the data with y and x, and CLICCA on the right.</summary>
     <Fact>
     Public Sub AvantiShowsTheProblemWithTheUnknowns()
         Pupil.Play(Sub(p)
@@ -17,7 +17,7 @@ Public Class RagionamentoTests
                    End Sub)
     End Sub
 
-    ''' <summary>Job 12: each click writes its step and shows the next; the last one offers the questions.</summary>
+    ''' <summary>Each click writes its step and shows the next; the last one offers the questions.</summary>
     <Fact>
     Public Sub TheReasoningChain()
         Dim played = Pupil.Play(Sub(p)
@@ -42,7 +42,7 @@ Public Class RagionamentoTests
     End Sub
 
     ''' <summary>
-    ''' Job 13: answers are compared without regard to case; a wrong one shows ERRATO and the right
+    ''' Answers are compared without regard to case; a wrong one shows ERRATO and the right
     ''' answer, and the same question comes again; right ones update the labels on the right.
     ''' </summary>
     <Fact>
@@ -65,7 +65,7 @@ Public Class RagionamentoTests
                      {reasoning.lblAddUno.Text, reasoning.lblAdd2bis.Text, reasoning.LblDatoy2.Text, reasoning.LblDatoy.Text, reasoning.lblDatox.Text})
     End Sub
 
-    ''' <summary>Job 14: PROVA shows the right answer and accepts every answer; NO leaves demo mode.</summary>
+    ''' <summary>PROVA shows the right answer and accepts every answer; NO leaves demo mode.</summary>
     <Fact>
     Public Sub DemoModeInTheQuestions()
         Dim played = Pupil.Play(Sub(p)
@@ -82,7 +82,7 @@ Public Class RagionamentoTests
         Assert.Equal({"GIUSTO ", "GIUSTO ", " ERRATO"}, played.Seen.Where(Function(s) Verdicts.Contains(s)))
     End Sub
 
-    ''' <summary>Job 15: C at the first question closes every window and asks nothing more.</summary>
+    ''' <summary>C at the first question closes every window and asks nothing more.</summary>
     <Fact>
     Public Sub AnsweringCAtTheFirstQuestionEndsTheProgram()
         Dim played = Pupil.Play(Sub(p)
@@ -93,7 +93,7 @@ Public Class RagionamentoTests
         Assert.StartsWith(" PER USCIRE DAL PROGRAMMA  SCRIVI C " & vbCrLf & "Questa è la domanda.", played.Seen(0))
     End Sub
 
-    ''' <summary>Job 15 in the last round: C at a question on the names of the terms ends the program too.</summary>
+    ''' <summary>In the last round, C at a question on the names of the terms ends the program too.</summary>
     <Fact>
     Public Sub AnsweringCInTheVocabularyRoundEndsTheProgram()
         Dim played = Pupil.Play(Sub(p)
@@ -104,7 +104,7 @@ Public Class RagionamentoTests
         Assert.Contains("OOOps, mi sono sbagliato, non hai finito", played.Seen)
     End Sub
 
-    ''' <summary>Job 16: the missing words and the names of the terms, up to ABBIAMO DAVVERO FINITO and ESCO.</summary>
+    ''' <summary>The missing words and the names of the terms, up to ABBIAMO DAVVERO FINITO and ESCO.</summary>
     <Fact>
     Public Sub TheLastRoundsUpToTheEnd()
         Dim played = Pupil.Play(Sub(p)
@@ -133,7 +133,7 @@ Public Class RagionamentoTests
                      played.Seen.Where(Function(s) Not Verdicts.Contains(s) And Not s.Contains("Questa è la domanda.")))
     End Sub
 
-    ''' <summary>Job 17: ESCO ends the program.</summary>
+    ''' <summary>ESCO ends the program.</summary>
     <Fact>
     Public Sub EscoEndsTheProgram()
         Pupil.Play(Sub(p)
