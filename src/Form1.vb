@@ -29,6 +29,8 @@ Public Class Form1
     Dim datox As String = "kg CARICATI"
 
     Dim testoMio As String
+    ' The pupil must type this string: one line, no line breaks. frase2 ends in a space, so
+    ' frase3 joins it directly.
     Dim testo As String = frase1 + " " + frase2 + frase3
     Dim errore As Integer
     Dim numCar As Integer
@@ -46,9 +48,6 @@ Public Class Form1
 
         LblTesto.Text = frase1 + " " + ControlChars.NewLine + frase2 + ControlChars.NewLine + frase3
 
-        ' The pupil must type this string: one line, no line breaks. frase2 ends in a space, so
-        ' frase3 joins it directly.
-        testo = frase1 + " " + frase2 + frase3
         BtnAvvio.Visible = False
     End Sub
 
